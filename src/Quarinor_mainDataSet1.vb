@@ -1,0 +1,3 @@
+Partial Class Quarinor_mainDataSet1
+
+End Class
