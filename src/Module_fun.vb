@@ -29,9 +29,12 @@ Module Module_fun
         End If
         Return Serch_Count_Table
     End Function
-    Function Serch_Count_Table_lgan(ByVal Sql As String) As Boolean
+    Function Serch_Count_Table_lgan(ByVal Sql As String, ParamArray values() As Object) As Boolean
         Dim Sr_Data As New DataTable
         Dim b As New OleDbDataAdapter(Sql, conn_Ligan)
+        For Each v As Object In values
+            b.SelectCommand.Parameters.AddWithValue("?", v)
+        Next
         b.Fill(Sr_Data)
         b.Dispose()
         If (Sr_Data.Rows.Count = 0) Then

@@ -43,8 +43,63 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public Property PCSerialNumber() As String
+            Get
+                Return CType(Me("PCSerialNumber"),String)
+            End Get
+            Set
+                Me("PCSerialNumber") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("False")>  _
+        Public Property AppActive() As Boolean
+            Get
+                Return CType(Me("AppActive"),Boolean)
+            End Get
+            Set
+                Me("AppActive") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=db\Quarinor_Main.mdb;Jet OLEDB:Database Password=YOUR_DB_PASSWORD;")>  _
+        Public ReadOnly Property Quarinor_mainConnectionString() As String
+            Get
+                Return CType(Me("Quarinor_mainConnectionString"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=db\Quarinor_Main.mdb;Jet OLEDB:Database Password=YOUR_DB_PASSWORD;")>  _
+        Public ReadOnly Property Quarinor_mainConnectionString1() As String
+            Get
+                Return CType(Me("Quarinor_mainConnectionString1"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("server=127.0.0.1;port=3306;database=telbetia_web;user id=telbetia;password=telbetia;SslMode=None;CharSet=utf8mb4")>  _
+        Public ReadOnly Property WebDbConnectionString() As String
+            Get
+                Return CType(Me("WebDbConnectionString"),String)
+            End Get
+        End Property
     End Class
 End Namespace
+
 
 Namespace My
     

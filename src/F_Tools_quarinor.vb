@@ -1,0 +1,42 @@
+Imports System.Data.OleDb
+''' <summary>
+''' The items of a self-evaluation tool (Tools_quarinor_fkrat): their status, evidence and source
+''' are edited in the grid and saved.
+''' </summary>
+Public Class F_Tools_quarinor
+    Private Sub F_Tools_quarinor_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        DataGridView1.AutoGenerateColumns = False
+        fillComb(Cmb_Tools, "Toll_name", "Tool_id", "SELECT Tool_id, Toll_name FROM Tools_quarinor ORDER BY Tool_id;")
+        fkratData()
+    End Sub
+    Private Sub fkratData()
+        Dim da As New OleDbDataAdapter("SELECT fkarh_id, fkarh, fkarh_status, shwahd, Source FROM Tools_quarinor_fkrat WHERE Tool_id = ? ORDER BY fkarh_id;", conn_main)
+        da.SelectCommand.Parameters.AddWithValue("Tool_id", If(Cmb_Tools.SelectedValue, 0))
+        Dim dt As New DataTable
+        da.Fill(dt)
+        da.Dispose()
+        DataGridView1.DataSource = dt
+    End Sub
+    Private Sub Cmb_Tools_SelectionChangeCommitted(sender As Object, e As EventArgs) Handles Cmb_Tools.SelectionChangeCommitted
+        fkratData()
+    End Sub
+    Private Sub Btn_save_Click(sender As Object, e As EventArgs) Handles Btn_save.Click
+        DataGridView1.EndEdit()
+        Try
+            If conn_main.State = ConnectionState.Closed Then conn_main.Open()
+            For Each r As DataGridViewRow In DataGridView1.Rows
+                Dim cmd As New OleDbCommand("UPDATE Tools_quarinor_fkrat SET fkarh_status = ?, shwahd = ?, Source = ? WHERE fkarh_id = ?;", conn_main)
+                cmd.Parameters.AddWithValue("fkarh_status", r.Cells("fkarh_status").Value)
+                cmd.Parameters.AddWithValue("shwahd", r.Cells("shwahd").Value)
+                cmd.Parameters.AddWithValue("Source", r.Cells("Source").Value)
+                cmd.Parameters.AddWithValue("fkarh_id", r.Cells("fkarh_id").Value)
+                cmd.ExecuteNonQuery()
+            Next
+            conn_main.Close()
+            MsgBox(my_msgSaveOky, my_msgInfo_Style, my_msgCaption)
+        Catch ex As Exception
+            conn_main.Close()
+            MessageBox.Show(ex.Message)
+        End Try
+    End Sub
+End Class
