@@ -1,0 +1,95 @@
+Imports System.Reflection
+Imports Mono.Data.Sqlite
+Imports TelbeTia.My
+
+''' <summary>
+''' Base of every test: a fresh copy of the databases in a temporary folder that becomes the
+''' current folder (the program's db\... paths are relative), and the modal boxes that the code
+''' under test opens answered from a Windows Forms timer, their texts kept.
+''' </summary>
+Public MustInherit Class TestBase
+    Implements IDisposable
+
+    Protected ReadOnly Folder As String
+    ''' <summary>Texts of the message boxes shown, in order.</summary>
+    Protected ReadOnly Messages As New List(Of String)
+    ''' <summary>Answers for the next message boxes; OK/Yes when empty.</summary>
+    Protected ReadOnly Answers As New Queue(Of DialogResult)
+    ''' <summary>Titles of the other modal forms that were shown, then closed.</summary>
+    Protected ReadOnly Dialogs As New List(Of String)
+    ''' <summary>What to do with a modal form that isn't a message box; closing it by default.</summary>
+    Protected OnDialog As Action(Of Form) = Sub(f) f.Close()
+    Private WithEvents Ticker As New Timer() With {.Interval = 50}
+    Private ReadOnly Before As New HashSet(Of Form)
+
+    Protected Sub New()
+        Folder = Path.Combine(Path.GetTempPath(), "telbetia-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(Path.Combine(Folder, "db"))
+        For Each f In Directory.GetFiles(Path.Combine(Path.GetDirectoryName(GetType(TestBase).Assembly.Location), "db"), "*.sql")
+            File.Copy(f, Path.Combine(Folder, "db", Path.GetFileName(f)))
+        Next
+        Environment.CurrentDirectory = Folder
+        TelbeTia.Module_con.conn_main.Close()
+        TelbeTia.Module_con.conn_Ligan.Close()
+        TelbeTia.MyVariables.school_id = 1
+        For Each f As Form In Application.OpenForms
+            Before.Add(f)
+        Next
+        Ticker.Start()
+    End Sub
+
+    Private Sub Ticker_Tick(sender As Object, e As EventArgs) Handles Ticker.Tick
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If Not f.Modal OrElse Before.Contains(f) Then Continue For
+            If f.GetType().Name = "MessageBoxForm" Then
+                Messages.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
+                f.DialogResult = If(Answers.Count > 0, Answers.Dequeue(), DialogResult.Yes)
+            Else
+                Before.Add(f)
+                Dialogs.Add(f.Name)
+                OnDialog(f)
+            End If
+        Next
+    End Sub
+
+    ''' <summary>Rows of a query on the live main database.</summary>
+    Protected Function Query(sql As String, Optional database As String = "Quarinor_Main.mdb") As DataTable
+        Using conn As New SqliteConnection("Data Source=" & Path.Combine(Folder, "db", database))
+            conn.Open()
+            Dim dt As New DataTable
+            Using da As New SqliteDataAdapter(sql, conn)
+                da.Fill(dt)
+            End Using
+            Return dt
+        End Using
+    End Function
+
+    Protected Function Scalar(sql As String, Optional database As String = "Quarinor_Main.mdb") As Object
+        Return Query(sql, database).Rows(0)(0)
+    End Function
+
+    ''' <summary>Lets the forms handle what is pending (layout, binding).</summary>
+    Protected Shared Sub Pump()
+        Application.DoEvents()
+    End Sub
+
+    Friend Shared ReadOnly Property Forms As MyProject.MyForms
+        Get
+            Return MyProject.Forms
+        End Get
+    End Property
+
+    Public Overridable Sub Dispose() Implements IDisposable.Dispose
+        Ticker.Stop()
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If Not Before.Contains(f) Then f.Close()
+        Next
+        TelbeTia.Module_con.conn_main.Close()
+        TelbeTia.Module_con.conn_Ligan.Close()
+        Environment.CurrentDirectory = Path.GetTempPath()
+        Try
+            Directory.Delete(Folder, True)
+        Catch
+        End Try
+    End Sub
+End Class
