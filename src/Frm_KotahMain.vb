@@ -36,7 +36,7 @@ Public Class Frm_KotahMain
             Tx_KOTH_Name.Text = data.Rows(0)(1)
             Cmb_Laval_ReportLast.Text = data.Rows(0)(2)
             Cmb_Laval_NWTG.Text = data.Rows(0)(3)
-            DP_Date_Koth.Text = data.Rows(0)(4)
+            DP_Date_Koth.Value = CDate(data.Rows(0)(4))
             Btn_delet.Enabled = True
             Btn_update.Enabled = True
             Btn_save.Enabled = False
@@ -46,7 +46,7 @@ Public Class Frm_KotahMain
         Tx_KOTH_Name.Text = String.Empty
         Cmb_Laval_ReportLast.Text = String.Empty
         Cmb_Laval_NWTG.Text = String.Empty
-        DP_Date_Koth.Text = String.Empty
+        DP_Date_Koth.Value = Now
 
         Btn_delet.Enabled = False
         Btn_update.Enabled = False

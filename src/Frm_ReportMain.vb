@@ -65,7 +65,7 @@ Public Class Frm_ReportMain
         Tx_Report_Quarinor.Text = DGV_Reports.Item(1, DGV_Reports.SelectedRows.Item(0).Index).Value
         Tx_Nsbah_school.Text = DGV_Reports.Item(2, DGV_Reports.SelectedRows.Item(0).Index).Value
         Cmb_Level_school.Text = DGV_Reports.Item(3, DGV_Reports.SelectedRows.Item(0).Index).Value
-        DP_Report_date.Text = DGV_Reports.Item(4, DGV_Reports.SelectedRows.Item(0).Index).Value
+        DP_Report_date.Value = CDate(DGV_Reports.Item(4, DGV_Reports.SelectedRows.Item(0).Index).Value)
         Cmb_TypeQuarinor.Text = DGV_Reports.Item(5, DGV_Reports.SelectedRows.Item(0).Index).Value
         Tx_mgal_edarh_madl.Text = DGV_Reports.Item(6, DGV_Reports.SelectedRows.Item(0).Index).Value
         Cmb_mgal_edarh_level.Text = DGV_Reports.Item(7, DGV_Reports.SelectedRows.Item(0).Index).Value
@@ -108,7 +108,7 @@ Public Class Frm_ReportMain
         Tx_Report_Quarinor.Text = String.Empty
         Tx_Nsbah_school.Text = String.Empty
         Cmb_Level_school.Text = String.Empty
-        DP_Report_date.Text = String.Empty
+        DP_Report_date.Value = Now
         Cmb_TypeQuarinor.Text = String.Empty
         Tx_mgal_edarh_madl.Text = String.Empty
         Cmb_mgal_edarh_level.Text = String.Empty

@@ -29,8 +29,11 @@ Public MustInherit Class TestBase
             File.Copy(f, Path.Combine(Folder, "db", Path.GetFileName(f)))
         Next
         Environment.CurrentDirectory = Folder
-        TelbeTia.Module_con.conn_main.Close()
-        TelbeTia.Module_con.conn_Ligan.Close()
+        For Each conn In {TelbeTia.Module_con.conn_main, TelbeTia.Module_con.conn_Ligan}
+            conn.Close()
+            conn.Open()
+            conn.Close()
+        Next
         TelbeTia.MyVariables.school_id = 1
         For Each f As Form In Application.OpenForms
             Before.Add(f)
@@ -67,6 +70,28 @@ Public MustInherit Class TestBase
     Protected Function Scalar(sql As String, Optional database As String = "Quarinor_Main.mdb") As Object
         Return Query(sql, database).Rows(0)(0)
     End Function
+
+    ''' <summary>Opens a screen as Form_Main's menu does: a child of the main window, then shown.</summary>
+    Protected Function Open(Of T As Form)(screen As T) As T
+        If Not Forms.Form_Main.Visible Then Forms.Form_Main.Show()
+        screen.MdiParent = Forms.Form_Main
+        screen.Show()
+        Pump()
+        Return screen
+    End Function
+
+    ''' <summary>Raises a control's event the way a user's mouse does (OnClick, OnMouseClick...).</summary>
+    Protected Shared Sub Raise(control As Control, method As String, Optional args As EventArgs = Nothing)
+        If args Is Nothing Then args = If(method.Contains("Mouse"), New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0), EventArgs.Empty)
+        control.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, New Type() {args.GetType()}, Nothing).Invoke(control, New Object() {args})
+    End Sub
+
+    ''' <summary>Selects row i of a grid, as a click on it does.</summary>
+    Protected Shared Sub SelectRow(grid As DataGridView, i As Integer)
+        grid.ClearSelection()
+        grid.CurrentCell = grid.Rows(i).Cells.Cast(Of DataGridViewCell).First(Function(c) c.Visible)
+        grid.Rows(i).Selected = True
+    End Sub
 
     ''' <summary>Lets the forms handle what is pending (layout, binding).</summary>
     Protected Shared Sub Pump()
