@@ -8,6 +8,7 @@ Imports System.Data
 Imports System.IO
 Imports System.Linq
 Imports System.Reflection
+Imports System.Runtime.CompilerServices
 Imports System.Windows.Forms
 Imports System.Xml.Linq
 
@@ -50,6 +51,7 @@ Namespace Microsoft.Reporting.WinForms
             Get
                 Return _resource
             End Get
+            <MethodImpl(MethodImplOptions.NoInlining)>
             Set(value As String)
                 _resource = value
                 _assembly = Assembly.GetCallingAssembly()
