@@ -81,7 +81,12 @@ Namespace Microsoft.Office.Interop.Excel
                 Return _owner.Sheet.Cell(CInt(rowIndex), CInt(columnIndex)).Value
             End Get
             Set(value As Object)
-                _owner.Sheet.Cell(CInt(rowIndex), CInt(columnIndex)).Value = If(TypeOf value Is DBNull, "", value)
+                Dim cell As IXLCell = _owner.Sheet.Cell(CInt(rowIndex), CInt(columnIndex))
+                If TypeOf value Is String Then
+                    cell.SetValue(CStr(value))
+                ElseIf Not TypeOf value Is DBNull Then
+                    cell.Value = value
+                End If
             End Set
         End Property
 

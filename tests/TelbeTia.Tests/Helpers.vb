@@ -47,8 +47,7 @@ Public MustInherit Class TestBase
             If f.GetType().Name = "MessageBoxForm" Then
                 Messages.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
                 f.DialogResult = If(Answers.Count > 0, Answers.Dequeue(), DialogResult.Yes)
-            Else
-                Before.Add(f)
+            ElseIf f.Visible Then
                 Dialogs.Add(f.Name)
                 OnDialog(f)
             End If
