@@ -28,6 +28,10 @@ Partial Class Form_Main
         Me.بياناتالمدرسةToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator14 = New System.Windows.Forms.ToolStripSeparator()
         Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStripSeparator16 = New System.Windows.Forms.ToolStripSeparator()
+        Me.نسخاحتياطيToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.استرجاعنسخةToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.استرجاعملفToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator15 = New System.Windows.Forms.ToolStripSeparator()
         Me.التعديلعلىمعاييرالإعتمادالمدرسيToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator11 = New System.Windows.Forms.ToolStripSeparator()
@@ -85,7 +89,7 @@ Partial Class Form_Main
         '
         'الاعداداتToolStripMenuItem
         '
-        Me.الاعداداتToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.بياناتالمدرسةToolStripMenuItem, Me.ToolStripSeparator14, Me.ToolStripMenuItem1, Me.ToolStripSeparator15, Me.التعديلعلىمعاييرالإعتمادالمدرسيToolStripMenuItem, Me.ToolStripSeparator11, Me.توزيعمؤشراتالتقويمالذاتيعلىمجالاتالاشرافToolStripMenuItem})
+        Me.الاعداداتToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.بياناتالمدرسةToolStripMenuItem, Me.ToolStripSeparator14, Me.ToolStripMenuItem1, Me.ToolStripSeparator15, Me.التعديلعلىمعاييرالإعتمادالمدرسيToolStripMenuItem, Me.ToolStripSeparator11, Me.توزيعمؤشراتالتقويمالذاتيعلىمجالاتالاشرافToolStripMenuItem, Me.ToolStripSeparator16, Me.نسخاحتياطيToolStripMenuItem, Me.استرجاعنسخةToolStripMenuItem, Me.استرجاعملفToolStripMenuItem})
         Me.الاعداداتToolStripMenuItem.ForeColor = System.Drawing.Color.Gold
         Me.الاعداداتToolStripMenuItem.Name = "الاعداداتToolStripMenuItem"
         Me.الاعداداتToolStripMenuItem.Size = New System.Drawing.Size(81, 36)
@@ -107,6 +111,29 @@ Partial Class Form_Main
         Me.ToolStripMenuItem1.Name = "ToolStripMenuItem1"
         Me.ToolStripMenuItem1.Size = New System.Drawing.Size(308, 24)
         Me.ToolStripMenuItem1.Text = "إضافة الموظفين"
+        '
+        'ToolStripSeparator16
+        '
+        Me.ToolStripSeparator16.Name = "ToolStripSeparator16"
+        Me.ToolStripSeparator16.Size = New System.Drawing.Size(305, 6)
+        '
+        'نسخاحتياطيToolStripMenuItem
+        '
+        Me.نسخاحتياطيToolStripMenuItem.Name = "نسخاحتياطيToolStripMenuItem"
+        Me.نسخاحتياطيToolStripMenuItem.Size = New System.Drawing.Size(308, 24)
+        Me.نسخاحتياطيToolStripMenuItem.Text = "نسخ احتياطي لقاعدة البيانات"
+        '
+        'استرجاعنسخةToolStripMenuItem
+        '
+        Me.استرجاعنسخةToolStripMenuItem.Name = "استرجاعنسخةToolStripMenuItem"
+        Me.استرجاعنسخةToolStripMenuItem.Size = New System.Drawing.Size(308, 24)
+        Me.استرجاعنسخةToolStripMenuItem.Text = "استرجاع نسخة احتياطية"
+        '
+        'استرجاعملفToolStripMenuItem
+        '
+        Me.استرجاعملفToolStripMenuItem.Name = "استرجاعملفToolStripMenuItem"
+        Me.استرجاعملفToolStripMenuItem.Size = New System.Drawing.Size(308, 24)
+        Me.استرجاعملفToolStripMenuItem.Text = "استرجاع ملف قاعدة البيانات"
         '
         'ToolStripSeparator15
         '
@@ -410,4 +437,8 @@ Partial Class Form_Main
     Friend WithEvents التعديلعلىمعاييرالإعتمادالمدرسيToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem1 As ToolStripMenuItem
     Friend WithEvents ToolStripSeparator15 As ToolStripSeparator
+    Friend WithEvents ToolStripSeparator16 As ToolStripSeparator
+    Friend WithEvents نسخاحتياطيToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents استرجاعنسخةToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents استرجاعملفToolStripMenuItem As ToolStripMenuItem
 End Class

@@ -135,4 +135,16 @@ Public Class Form_Main
         F_Emp.MdiParent = Me
         F_Emp.Show()
     End Sub
+
+    Private Sub نسخاحتياطيToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles نسخاحتياطيToolStripMenuItem.Click
+        backup_all_db()
+    End Sub
+
+    Private Sub استرجاعنسخةToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles استرجاعنسخةToolStripMenuItem.Click
+        unbackup_All_Data()
+    End Sub
+
+    Private Sub استرجاعملفToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles استرجاعملفToolStripMenuItem.Click
+        unbackup_onFile()
+    End Sub
 End Class

@@ -29,8 +29,8 @@ Module Module_backup
         dlg_unBackup.Filter = "Access |*.mdb"
         If dlg_unBackup.ShowDialog = vbOK Then
             path_sav_all = dlg_unBackup.FileName
-            ' The chosen .mdb is always written as Quarinor.mdb, whatever its own name.
-            Dim target_file As String = sorc_Data_all & "\Quarinor.mdb"
+            ' The chosen .mdb is always written as the live database, whatever its own name.
+            Dim target_file As String = sorc_Data_all & "\" & Quarinor_Main
             My.Computer.FileSystem.CopyFile(path_sav_all, target_file, True)
             MsgBox("تم الإسترجاع بنجاح ", MsgBoxStyle.OkOnly, "رسالة تنبية !")
         End If
