@@ -6,8 +6,8 @@ Imports System.Data.OleDb
 Public Class F_SgL_MglS
     Private Function RunLgan(sql As String, ParamArray values() As Object) As DataTable
         Dim cmd As New OleDbCommand(sql, conn_Ligan)
-        For Each v As Object In values
-            cmd.Parameters.AddWithValue("?", v)
+        For i As Integer = 0 To values.Length - 1
+            cmd.Parameters.AddWithValue("p" & i, values(i))
         Next
         Dim dt As New DataTable
         Dim da As New OleDbDataAdapter(cmd)

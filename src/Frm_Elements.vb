@@ -6,8 +6,8 @@ Imports System.Data.OleDb
 Public Class Frm_Elements
     Private Sub Run(sql As String, ParamArray values() As Object)
         Dim cmd As New OleDbCommand(sql, conn_main)
-        For Each v As Object In values
-            cmd.Parameters.AddWithValue("?", v)
+        For i As Integer = 0 To values.Length - 1
+            cmd.Parameters.AddWithValue("p" & i, values(i))
         Next
         If conn_main.State = ConnectionState.Closed Then conn_main.Open()
         cmd.ExecuteNonQuery()

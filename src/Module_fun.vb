@@ -32,8 +32,8 @@ Module Module_fun
     Function Serch_Count_Table_lgan(ByVal Sql As String, ParamArray values() As Object) As Boolean
         Dim Sr_Data As New DataTable
         Dim b As New OleDbDataAdapter(Sql, conn_Ligan)
-        For Each v As Object In values
-            b.SelectCommand.Parameters.AddWithValue("?", v)
+        For i As Integer = 0 To values.Length - 1
+            b.SelectCommand.Parameters.AddWithValue("p" & i, values(i))
         Next
         b.Fill(Sr_Data)
         b.Dispose()

@@ -21,6 +21,7 @@ Public MustInherit Class TestBase
     Protected OnDialog As Action(Of Form) = Sub(f) f.Close()
     Private WithEvents Ticker As New Timer() With {.Interval = 50}
     Private ReadOnly Before As New HashSet(Of Form)
+    Private ReadOnly Handling As New HashSet(Of Form)
 
     Protected Sub New()
         Folder = Path.Combine(Path.GetTempPath(), "telbetia-" & Guid.NewGuid().ToString("N"))
@@ -47,9 +48,13 @@ Public MustInherit Class TestBase
             If f.GetType().Name = "MessageBoxForm" Then
                 Messages.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
                 f.DialogResult = If(Answers.Count > 0, Answers.Dequeue(), DialogResult.Yes)
-            ElseIf f.Visible Then
+            ElseIf f.Visible AndAlso Handling.Add(f) Then
                 Dialogs.Add(f.Name)
-                OnDialog(f)
+                ' Posted, so that a box that the answer itself opens is answered by a later tick.
+                f.BeginInvoke(Sub()
+                                  OnDialog(f)
+                                  Handling.Remove(f)
+                              End Sub)
             End If
         Next
     End Sub
