@@ -23,9 +23,10 @@ Public Class BackupTests
                            CType(dialog, FolderBrowserDialog).SelectedPath = chosen
                            f.DialogResult = DialogResult.OK
                        Else
-                           Dim flags = BindingFlags.NonPublic Or BindingFlags.Instance
-                           CType(GetType(FileDialog).GetField("fileNameComboBox", flags).GetValue(dialog), Control).Text = chosen
-                           CType(GetType(FileDialog).GetField("openSaveButton", flags).GetValue(dialog), Button).PerformClick()
+                           ' Mono's file dialog takes a close that its own buttons didn't make for Cancel.
+                           GetType(FileDialog).GetField("disable_form_closed_event", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(dialog, True)
+                           CType(dialog, OpenFileDialog).FileName = chosen
+                           f.DialogResult = DialogResult.OK
                        End If
                    End Sub
     End Sub

@@ -20,8 +20,8 @@ Public MustInherit Class TestBase
     ''' <summary>What to do with a modal form that isn't a message box; closing it by default.</summary>
     Protected OnDialog As Action(Of Form) = Sub(f) f.Close()
     Private WithEvents Ticker As New Timer() With {.Interval = 50}
+    Private WithEvents DialogTicker As New Timer() With {.Interval = 50}
     Private ReadOnly Before As New HashSet(Of Form)
-    Private ReadOnly Handling As New HashSet(Of Form)
 
     Protected Sub New()
         Folder = Path.Combine(Path.GetTempPath(), "telbetia-" & Guid.NewGuid().ToString("N"))
@@ -40,24 +40,27 @@ Public MustInherit Class TestBase
             Before.Add(f)
         Next
         Ticker.Start()
+        DialogTicker.Start()
     End Sub
 
+    ''' <summary>Message boxes; a timer of their own, so that a box that a dialog's answer opens is answered too.</summary>
     Private Sub Ticker_Tick(sender As Object, e As EventArgs) Handles Ticker.Tick
-        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-            If Not f.Modal OrElse Before.Contains(f) Then Continue For
-            If f.GetType().Name = "MessageBoxForm" Then
-                Messages.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
-                f.DialogResult = If(Answers.Count > 0, Answers.Dequeue(), DialogResult.Yes)
-            ElseIf f.Visible AndAlso Handling.Add(f) Then
-                Dialogs.Add(f.Name)
-                ' Posted, so that a box that the answer itself opens is answered by a later tick.
-                f.BeginInvoke(Sub()
-                                  OnDialog(f)
-                                  Handling.Remove(f)
-                              End Sub)
-            End If
+        For Each f As Form In Modals().Where(Function(m) m.GetType().Name = "MessageBoxForm")
+            Messages.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
+            f.DialogResult = If(Answers.Count > 0, Answers.Dequeue(), DialogResult.Yes)
         Next
     End Sub
+
+    Private Sub DialogTicker_Tick(sender As Object, e As EventArgs) Handles DialogTicker.Tick
+        For Each f As Form In Modals().Where(Function(m) m.GetType().Name <> "MessageBoxForm" AndAlso m.Visible)
+            Dialogs.Add(f.Name)
+            OnDialog(f)
+        Next
+    End Sub
+
+    Private Function Modals() As List(Of Form)
+        Return Application.OpenForms.Cast(Of Form).Where(Function(f) f.Modal AndAlso Not Before.Contains(f)).ToList()
+    End Function
 
     ''' <summary>Rows of a query on the live main database.</summary>
     Protected Function Query(sql As String, Optional database As String = "Quarinor_Main.mdb") As DataTable
@@ -110,6 +113,7 @@ Public MustInherit Class TestBase
 
     Public Overridable Sub Dispose() Implements IDisposable.Dispose
         Ticker.Stop()
+        DialogTicker.Stop()
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             If Not Before.Contains(f) Then f.Close()
         Next
