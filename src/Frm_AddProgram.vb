@@ -27,11 +27,11 @@ Public Class Frm_AddProgram
             DaPro.Fill(DTa4)
             DaPro.Dispose()
             TxT_Program_id.Text = DTa4.Rows(0)(0).ToString
-            ListBox_Mgal.SelectedValue = DTa4.Rows(0)(1).ToString
-            ListBox_miyar.SelectedValue = DTa4.Rows(0)(2).ToString
+            ListBox_Mgal.SelectedValue = DTa4.Rows(0)(1)
+            ListBox_miyar.SelectedValue = DTa4.Rows(0)(2)
             Dim sqlM As String = "SELECT tb_Moashrat_db.Moashr_id, tb_Moashrat_db.name_m_a_m, tb_Moashrat_db.Miyar_id FROM tb_Moashrat_db WHERE (((tb_Moashrat_db.Miyar_id)=" & ListBox_miyar.SelectedValue & "));"
             fillComb(ComboBox_Moashr, "name_m_a_m", "Moashr_id", sqlM)
-            ComboBox_Moashr.SelectedValue = DTa4.Rows(0)(3).ToString
+            ComboBox_Moashr.SelectedValue = DTa4.Rows(0)(3)
             If DTa4.Rows(0)(4).ToString = "إجراء" Then
                 RadioButton1.Checked = True
             Else

@@ -67,7 +67,7 @@ INSERT INTO tb_Moashrat_db (Rmz, name_m_a_m, Mgal_id, Miyar_id, MJAL_Eshraf_id) 
   ('1-1-1', 'تقود الإدارة المدرسية العمل بفاعلية', 1, 1, 1), ('1-1-2', 'توزع المهام على العاملين', 1, 1, 1), ('1-2-1', 'تعد المدرسة خطة تشغيلية', 1, 2, 1),
   ('2-1-1', 'ينوع المعلمون استراتيجيات التدريس', 2, 3, 2), ('2-2-1', 'يستخدم المعلمون أدوات تقويم متنوعة', 2, 4, 2),
   ('3-1-1', 'يحقق الطلاب مستويات تحصيل مرتفعة', 3, 5, 2), ('4-1-1', 'المبنى آمن ومهيأ للتعلم', 4, 6, 3);
-INSERT INTO Priority_db (Priority_id, PriorityName) VALUES (1, 'أولوية أولى'), (2, 'أولوية ثانية'), (3, 'أولوية ثالثة');
+INSERT INTO Priority_db (Priority_id, PriorityName) VALUES (1, 'عال'), (2, 'متوسط'), (3, 'منخفظ');
 INSERT INTO tb_Modah (Modah) VALUES ('شهر'), ('فصل دراسي'), ('عام دراسي');
 INSERT INTO tb_Ehtyg (Ehtyg) VALUES ('تدريب'), ('تجهيزات');
 INSERT INTO tb_Eslob (Eslob) VALUES ('ورشة عمل'), ('زيارة');
