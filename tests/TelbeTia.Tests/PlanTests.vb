@@ -52,6 +52,8 @@ Public Class PlanTests
         Assert.Equal({"1-1-1", "1-1-2"}, rows.Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))))
         Assert.Equal("الانطلاق", rows.Rows(1)(2))
         Assert.Equal(2, f.DGV_ReportMosher.Rows.Count)
+        f.Butt_print.PerformClick()
+        Assert.Equal(2, ReportTests.Shown().Item1.Rows.Count)
         SelectRow(f.DGV_ReportMosher, 0)
         f.Butt_delet.PerformClick()
         Assert.Equal(1L, Scalar("SELECT COUNT(*) FROM Rport_Quarinor_detales"))
