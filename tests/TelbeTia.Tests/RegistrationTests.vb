@@ -95,4 +95,13 @@ Public Class RegistrationTests
         Assert.Contains("مفتاح التفعيل", f.Lbl_Steps.Text)
         Assert.True(f.Visible)
     End Sub
+    <Fact>
+    Public Sub CheckConnWeb_SaysSoWhenTheServerCannotBeReached()
+        Dim cls As New ClaWdata()
+        Assert.True(cls.CheckConnWeb())
+        cls.xConn.Close()
+        cls.xConn.ConnectionString = "server=127.0.0.1;port=1;user id=telbetia;password=telbetia;Connect Timeout=2"
+        Assert.False(cls.CheckConnWeb())
+        Assert.StartsWith("تعذر الاتصال بالخادم", Messages.Single())
+    End Sub
 End Class
