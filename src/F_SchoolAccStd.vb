@@ -26,16 +26,10 @@ Public Class F_SchoolAccStd
     Private Sub Btn_save_Click(sender As Object, e As EventArgs) Handles Btn_save.Click
         DataGridView1.EndEdit()
         Try
-            If conn_main.State = ConnectionState.Closed Then conn_main.Open()
             For Each r As DataGridViewRow In DataGridView1.Rows
-                Dim cmd As New OleDbCommand("UPDATE tb_Moashrat_db SET Rmz = ?, name_m_a_m = ?, school_kas = ? WHERE Moashr_id = ?;", conn_main)
-                cmd.Parameters.AddWithValue("Rmz", r.Cells("Rmz").Value)
-                cmd.Parameters.AddWithValue("name_m_a_m", r.Cells("name_m_a_m").Value)
-                cmd.Parameters.AddWithValue("school_kas", CBool(If(r.Cells("school_kas").Value, False)))
-                cmd.Parameters.AddWithValue("Moashr_id", r.Cells("Moashr_id").Value)
-                cmd.ExecuteNonQuery()
+                RunCommand("UPDATE tb_Moashrat_db SET Rmz = ?, name_m_a_m = ?, school_kas = ? WHERE Moashr_id = ?;",
+                           r.Cells("Rmz").Value, r.Cells("name_m_a_m").Value, CBool(If(r.Cells("school_kas").Value, False)), r.Cells("Moashr_id").Value)
             Next
-            conn_main.Close()
             MsgBox(my_msgSaveOky, my_msgInfo_Style, my_msgCaption)
         Catch ex As Exception
             conn_main.Close()

@@ -23,16 +23,10 @@ Public Class F_Tools_quarinor
     Private Sub Btn_save_Click(sender As Object, e As EventArgs) Handles Btn_save.Click
         DataGridView1.EndEdit()
         Try
-            If conn_main.State = ConnectionState.Closed Then conn_main.Open()
             For Each r As DataGridViewRow In DataGridView1.Rows
-                Dim cmd As New OleDbCommand("UPDATE Tools_quarinor_fkrat SET fkarh_status = ?, shwahd = ?, Source = ? WHERE fkarh_id = ?;", conn_main)
-                cmd.Parameters.AddWithValue("fkarh_status", r.Cells("fkarh_status").Value)
-                cmd.Parameters.AddWithValue("shwahd", r.Cells("shwahd").Value)
-                cmd.Parameters.AddWithValue("Source", r.Cells("Source").Value)
-                cmd.Parameters.AddWithValue("fkarh_id", r.Cells("fkarh_id").Value)
-                cmd.ExecuteNonQuery()
+                RunCommand("UPDATE Tools_quarinor_fkrat SET fkarh_status = ?, shwahd = ?, Source = ? WHERE fkarh_id = ?;",
+                           r.Cells("fkarh_status").Value, r.Cells("shwahd").Value, r.Cells("Source").Value, r.Cells("fkarh_id").Value)
             Next
-            conn_main.Close()
             MsgBox(my_msgSaveOky, my_msgInfo_Style, my_msgCaption)
         Catch ex As Exception
             conn_main.Close()

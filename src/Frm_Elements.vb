@@ -1,18 +1,8 @@
-Imports System.Data.OleDb
 ''' <summary>
 ''' The elements of a supervision domain (Elements_ESHRAF_db): listed, added, renamed, deleted.
 ''' Opened from F_Kotah_Eshraf.
 ''' </summary>
 Public Class Frm_Elements
-    Private Sub Run(sql As String, ParamArray values() As Object)
-        Dim cmd As New OleDbCommand(sql, conn_main)
-        For i As Integer = 0 To values.Length - 1
-            cmd.Parameters.AddWithValue("p" & i, values(i))
-        Next
-        If conn_main.State = ConnectionState.Closed Then conn_main.Open()
-        cmd.ExecuteNonQuery()
-        conn_main.Close()
-    End Sub
     Private Sub Frm_Elements_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         fillComb(Cmb_MJAL_Eshraf, "MJAL_Eshraf", "MJAL_Eshraf_id", "SELECT MJAL_Eshraf_id, MJAL_Eshraf FROM MJAL_ESHRAF_db WHERE MJAL_Eshraf_id <> 0 ORDER BY MJAL_Eshraf_id;")
         elementsData()
@@ -38,7 +28,7 @@ Public Class Frm_Elements
             MsgBox("فضلا اكتب اسم العنصر", my_msgInfo_Style, my_msgCaption)
             Exit Sub
         End If
-        Run("INSERT INTO Elements_ESHRAF_db (ElementName, MJAL_Eshraf_id) VALUES (?, ?);", Trim(TxT_ElementName.Text), Cmb_MJAL_Eshraf.SelectedValue)
+        RunCommand("INSERT INTO Elements_ESHRAF_db (ElementName, MJAL_Eshraf_id) VALUES (?, ?);", Trim(TxT_ElementName.Text), Cmb_MJAL_Eshraf.SelectedValue)
         elementsData()
     End Sub
     Private Sub Butt_update_Click(sender As Object, e As EventArgs) Handles Butt_update.Click
@@ -46,12 +36,12 @@ Public Class Frm_Elements
             MsgBox("فضلا اكتب اسم العنصر", my_msgInfo_Style, my_msgCaption)
             Exit Sub
         End If
-        Run("UPDATE Elements_ESHRAF_db SET ElementName = ? WHERE Elament_id = ?;", Trim(TxT_ElementName.Text), SelectedId())
+        RunCommand("UPDATE Elements_ESHRAF_db SET ElementName = ? WHERE Elament_id = ?;", Trim(TxT_ElementName.Text), SelectedId())
         elementsData()
     End Sub
     Private Sub Butt_delet_Click(sender As Object, e As EventArgs) Handles Butt_delet.Click
         If MsgBox("هل أنت متأكد أنك تريد حذف العنصر", my_msgQuestion_Style, my_msgCaption) = MsgBoxResult.Yes Then
-            Run("DELETE FROM Elements_ESHRAF_db WHERE Elament_id = ?;", SelectedId())
+            RunCommand("DELETE FROM Elements_ESHRAF_db WHERE Elament_id = ?;", SelectedId())
             elementsData()
         End If
     End Sub

@@ -160,6 +160,21 @@ Module Module_fun
 
 
     End Sub
+    ''' <summary>
+    ''' Runs one command on conn_main with the values bound in order to its ? marks. Errors go to the
+    ''' caller.
+    ''' </summary>
+    Sub RunCommand(sql As String, ParamArray values() As Object)
+        Dim s As New OleDbCommand(sql, conn_main)
+        For i As Integer = 0 To values.Length - 1
+            s.Parameters.AddWithValue("p" & i, values(i))
+        Next
+        If conn_main.State = ConnectionState.Closed Then
+            conn_main.Open()
+        End If
+        s.ExecuteNonQuery()
+        conn_main.Close()
+    End Sub
     Sub InsertData2(sql As String)
         Try
             Dim s As New OleDbCommand(sql, conn_main)

@@ -1,4 +1,3 @@
-Imports System.Data.OleDb
 Imports System.Security.Cryptography
 Imports System.Text
 ''' <summary>
@@ -44,12 +43,7 @@ Public Class SydanexClass
         Return tb.Rows(0)(0).ToString
     End Function
     Public Sub Updat_NumberSchoolWzarh(number As String)
-        Dim cmd As New OleDbCommand("UPDATE Schools SET number_wzarh = ? WHERE school_id = ?;", conn_main)
-        cmd.Parameters.AddWithValue("number_wzarh", number)
-        cmd.Parameters.AddWithValue("school_id", school_id)
-        If conn_main.State = ConnectionState.Closed Then conn_main.Open()
-        cmd.ExecuteNonQuery()
-        conn_main.Close()
+        RunCommand("UPDATE Schools SET number_wzarh = ? WHERE school_id = ?;", number, school_id)
         number_wzarh_v = number
     End Sub
     ''' <summary>

@@ -42,6 +42,7 @@ Namespace Microsoft.Reporting.WinForms
     Public Class LocalReport
         Private _resource As String = ""
         Private _assembly As Assembly
+        Private _definition As XDocument
         Friend ReadOnly Values As New Dictionary(Of String, String)
 
         Public ReadOnly Property DataSources As New Collection(Of ReportDataSource)
@@ -55,17 +56,20 @@ Namespace Microsoft.Reporting.WinForms
             Set(value As String)
                 _resource = value
                 _assembly = Assembly.GetCallingAssembly()
+                _definition = Nothing
                 Values.Clear()
             End Set
         End Property
 
-        ''' <summary>The report definition: the embedded .rdlc, or an error when it is missing.</summary>
+        ''' <summary>The report definition: the embedded .rdlc, read once, or an error when it is missing.</summary>
         Friend Function Definition() As XDocument
+            If _definition IsNot Nothing Then Return _definition
             Dim stream As Stream = If(_assembly Is Nothing, Nothing, _assembly.GetManifestResourceStream(_resource))
             If stream Is Nothing Then Throw New InvalidOperationException("The report definition '" & _resource & "' has not been specified.")
             Using stream
-                Return XDocument.Load(stream)
+                _definition = XDocument.Load(stream)
             End Using
+            Return _definition
         End Function
 
         Friend Function Declared(element As String) As List(Of String)
