@@ -11,8 +11,8 @@ Module FunMoashrat
                            & "HAVING (((MJAL_Eshraf_id)=" & Mjal_id & ") AND ((koth_main_id)=" & koth_main_id & "));")
         Dim tabDataCounStrengths As DataTable = readData("SELECT Count(Kotah_Moasher_ID) AS CountMoashrat FROM Sql_Koth_Moashrat GROUP BY MJAL_Eshraf_id, koth_main_id,Strengths_Weaknesses " _
           & "HAVING (((MJAL_Eshraf_id)=" & Mjal_id & ") AND ((koth_main_id)=" & koth_main_id & ") AND ((Strengths_Weaknesses)='ضعف'));")
-        ' With no indicators for the domain there is no row, and Rows(0) throws. So the divisor is
-        ' never zero here.
+        ' With no indicators for the domain there is no row, and the ratio is 0.
+        If tabDataCountCount.Rows.Count = 0 Then Return 0
         Dim RatioCount As Double = 100 / tabDataCountCount.Rows(0)(0)
         ' When no indicator is marked ضعف, no group row comes back and the ratio is 0.
         If tabDataCounStrengths.Rows.Count <> 0 Then
@@ -31,6 +31,7 @@ Module FunMoashrat
                            & "HAVING (((MJAL_Eshraf_id)=" & Mjal_id & ") AND ((koth_main_id)=" & koth_main_id & "));")
         Dim tabDataCounStrengths As DataTable = readData("SELECT Count(Kotah_Moasher_ID) AS CountMoashrat FROM Sql_Koth_Moashrat GROUP BY MJAL_Eshraf_id, koth_main_id,Strengths_Weaknesses " _
           & "HAVING (((MJAL_Eshraf_id)=" & Mjal_id & ") AND ((koth_main_id)=" & koth_main_id & ") AND ((Strengths_Weaknesses)='قوة'));")
+        If tabDataCountCount.Rows.Count = 0 Then Return 0
         Dim RatioCount As Double = 100 / tabDataCountCount.Rows(0)(0)
         If tabDataCounStrengths.Rows.Count <> 0 Then
             RatioStrengths_Mjal = RatioCount * tabDataCounStrengths.Rows(0)(0)

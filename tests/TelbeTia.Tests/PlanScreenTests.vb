@@ -168,6 +168,18 @@ Public Class PlanScreenTests
     End Sub
 
     <Fact>
+    Public Sub KothEshrafAnalysis_ADomainWithNoIndicatorGetsZero()
+        SeedPlan()
+        Query("UPDATE Koth_Moashrat SET MJAL_Eshraf_id = 1;")
+        Dim f = Open(New F_KothEshrafAnalysis())
+        f.List_Kotah.SelectedIndex = 0
+        f.Button1.PerformClick()
+        Dim rows = Query("SELECT MJAL_Eshraf_id, madl_Weaknesses, madl_Strengths FROM Mjalat_Analysis_Eshraf ORDER BY MJAL_Eshraf_id")
+        Assert.Equal({"1:50:50", "2:0:0", "3:0:0"}, rows.Rows.Cast(Of DataRow).Select(Function(r) String.Join(":", r.ItemArray)))
+        Assert.Equal(3, f.DGV_kotahMoashrat.Rows.Count)
+    End Sub
+
+    <Fact>
     Public Sub NeedSupport_SavesTheTickedProcedures()
         SeedProcedures()
         Dim f = Open(New F_NeedSupport())
