@@ -9,6 +9,8 @@ Public Class Frm_Elements
     End Sub
     Private Sub elementsData()
         DataGridView1.DataSource = readData("SELECT Elament_id, ElementName FROM Elements_ESHRAF_db WHERE MJAL_Eshraf_id = " & Val(Cmb_MJAL_Eshraf.SelectedValue) & " ORDER BY Elament_id;")
+        ' The supervision plan that opened this screen offers the changed elements at once.
+        F_Kotah_Eshraf.Cmb_Mjal_Eshraf_SelectedValueChanged(Me, EventArgs.Empty)
         clearText()
     End Sub
     Private Sub clearText()

@@ -63,7 +63,9 @@ Public Class NewScreenTests
 
     <Fact>
     Public Sub Elements_OpenFromTheSupervisionPlan_AddRenameDelete()
-        Dim kotah = Open(New F_Kotah_Eshraf())
+        Dim kotah = Open(Forms.F_Kotah_Eshraf)
+        kotah.Cmb_Mjal_Eshraf.SelectedIndex = 1
+        Dim offered As String() = Nothing
         OnDialog = Sub(d)
                        Dim f = CType(d, Frm_Elements)
                        f.Btn_save.PerformClick()
@@ -71,6 +73,7 @@ Public Class NewScreenTests
                        Raise(f.Cmb_MJAL_Eshraf, "OnSelectionChangeCommitted")
                        f.TxT_ElementName.Text = "الاختبارات"
                        f.Btn_save.PerformClick()
+                       offered = kotah.Cmb_Elements.Items.Cast(Of DataRowView).Select(Function(r) r("ElementName").ToString()).ToArray()
                        f.TxT_ElementName.Text = "الواجبات"
                        f.Btn_save.PerformClick()
                        SelectRow(f.DataGridView1, 1)
@@ -85,6 +88,7 @@ Public Class NewScreenTests
         kotah.btn_openForm.PerformClick()
         Assert.Contains("Frm_Elements", Dialogs)
         Assert.Equal("فضلا اكتب اسم العنصر", Messages.First())
+        Assert.Contains("الاختبارات", offered)
         Assert.Equal("التقويم المستمر,الواجبات", Scalar("SELECT group_concat(ElementName) FROM Elements_ESHRAF_db WHERE MJAL_Eshraf_id = 2 ORDER BY Elament_id"))
     End Sub
 End Class
