@@ -133,6 +133,27 @@ Public Class F_TwziaMoashratToMgalEshraf
     End Sub
 
 
+    Private Sub DGV_Moashrat_EditingControlShowing(sender As Object, e As DataGridViewEditingControlShowingEventArgs) Handles DGV_Moashrat.EditingControlShowing
+        ' The drop-down opens on the supervision area the row holds.
+        If TypeOf e.Control Is ComboBox Then CType(e.Control, ComboBox).SelectedValue = Me.DGV_Moashrat.CurrentCell.Value
+    End Sub
+
+    Private Sub DGV_Moashrat_DataError(sender As Object, e As DataGridViewDataErrorEventArgs) Handles DGV_Moashrat.DataError
+        ' The supervision area picked in the cell's drop-down is kept as its id, and the edit ends.
+        If e.ColumnIndex = 5 AndAlso TypeOf Me.DGV_Moashrat.EditingControl Is ComboBox Then
+            Me.DGV_Moashrat.Item(5, e.RowIndex).Value = CType(Me.DGV_Moashrat.EditingControl, ComboBox).SelectedValue
+            Me.DGV_Moashrat.CancelEdit()
+        End If
+    End Sub
+
+    Private Sub DGV_Moashrat_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs) Handles DGV_Moashrat.CellFormatting
+        ' The supervision-area column shows the name of the id it holds.
+        If e.ColumnIndex = 5 AndAlso IsNumeric(e.Value) AndAlso Me.MJAL_Eshraf_id.DataSource IsNot Nothing Then
+            Dim found() As DataRow = CType(Me.MJAL_Eshraf_id.DataSource, DataTable).Select("MJAL_Eshraf_id=" & e.Value)
+            If found.Length <> 0 Then e.Value = found(0)("MJAL_Eshraf")
+        End If
+    End Sub
+
     Private Sub Butt_save_Click(sender As Object, e As EventArgs) Handles Butt_save.Click
         ' With an empty grid nothing is saved and no success message is shown.
         If Me.DGV_Moashrat.Rows.Count = 0 Then

@@ -48,17 +48,28 @@ Public Class PlanScreenTests
 
     <Fact>
     Public Sub TwziaMoashrat_SavesTheChosenSupervisionDomain()
-        Query("INSERT INTO Rport_Quarinor_detales (Report_Quarinor_ID, Moashr_id, MJAL_Eshraf_id) VALUES (1, 2, 1);")
+        Query("INSERT INTO Rport_Quarinor_detales (Report_Quarinor_ID, Moashr_id, MJAL_Eshraf_id) VALUES (1, 1, 1), (1, 2, 1);")
         Dim f = Open(New F_TwziaMoashratToMgalEshraf())
         f.ListMgal.SelectedIndex = 0
         Raise(f.ListMgal, "OnMouseClick")
         f.ListBox_miyar.SelectedIndex = 0
         Raise(f.ListBox_miyar, "OnMouseClick")
         Assert.Equal({"1-1-1", "1-1-2"}, Column(f.DGV_Moashrat, 3))
-        f.DGV_Moashrat.Item(5, 1).Value = 3
+        Assert.Equal("الإشراف الإداري", f.DGV_Moashrat.Item(5, 0).FormattedValue)
+        ' Picked as a user does: in the cell's drop-down, row after row, then on to another cell.
+        For Each pick In {(Row:=0, Index:=2), (Row:=1, Index:=3)}
+            f.DGV_Moashrat.CurrentCell = f.DGV_Moashrat.Item(5, pick.Row)
+            f.DGV_Moashrat.BeginEdit(True)
+            CType(f.DGV_Moashrat.EditingControl, ComboBox).SelectedIndex = pick.Index
+            f.DGV_Moashrat.CurrentCell = f.DGV_Moashrat.Item(4, pick.Row)
+        Next
+        ' A drop-down opened and left without a pick keeps the row's area.
+        f.DGV_Moashrat.CurrentCell = f.DGV_Moashrat.Item(5, 0)
+        f.DGV_Moashrat.BeginEdit(True)
+        f.DGV_Moashrat.CurrentCell = f.DGV_Moashrat.Item(4, 0)
         f.Butt_save.PerformClick()
-        Assert.Equal(3L, Scalar("SELECT MJAL_Eshraf_id FROM tb_Moashrat_db WHERE Moashr_id = 2"))
-        Assert.Equal(3L, Scalar("SELECT MJAL_Eshraf_id FROM Rport_Quarinor_detales WHERE Moashr_id = 2"))
+        Assert.Equal("2,3", Scalar("SELECT group_concat(MJAL_Eshraf_id) FROM (SELECT MJAL_Eshraf_id FROM tb_Moashrat_db WHERE Moashr_id IN (1, 2) ORDER BY Moashr_id)"))
+        Assert.Equal("2,3", Scalar("SELECT group_concat(MJAL_Eshraf_id) FROM (SELECT MJAL_Eshraf_id FROM Rport_Quarinor_detales ORDER BY Moashr_id)"))
         f.ListMgalEshraf.SelectedIndex = 2
         Raise(f.ListMgalEshraf, "OnMouseClick")
         Assert.Equal({"1-1-2", "4-1-1"}, Column(f.DGV_Moashrat, 3))
