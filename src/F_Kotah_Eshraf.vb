@@ -45,13 +45,14 @@ Public Class F_Kotah_Eshraf
         End Try
     End Sub
     Private Sub DGV_ProceduresEshraf_MouseClick(sender As Object, e As MouseEventArgs) Handles DGV_ProceduresEshraf.MouseClick
-        If DGV_ProceduresEshraf.Rows.Count = 0 Then Exit Sub
+        If DGV_ProceduresEshraf.SelectedRows.Count = 0 Then Exit Sub
 
         Dim rowNum As Integer = DGV_ProceduresEshraf.SelectedRows(0).Index
 
         ' Setting the domain raises SelectedValueChanged, which reloads Cmb_Elements for that
         ' domain.
         Cmb_Mjal_Eshraf.SelectedValue = DGV_ProceduresEshraf.Item(3, rowNum).Value
+        Cmb_Elements.SelectedValue = DGV_ProceduresEshraf.Item(4, rowNum).Value
         TxT_ProcedureName.Text = CStr(DGV_ProceduresEshraf.Item(5, rowNum).Value)
         TxT_Ehtyg.Text = CStr(DGV_ProceduresEshraf.Item(6, rowNum).Value)
         TxT_Eslob.Text = CStr(DGV_ProceduresEshraf.Item(7, rowNum).Value)
