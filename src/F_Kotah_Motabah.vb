@@ -75,7 +75,7 @@ Public Class F_Kotah_Motabah
         If DataGridView1.Rows.Count <> 0 Then
 
             For I = 0 To DataGridView1.Rows.Count - 1
-                UpData2("UPDATE Koth_Procedures SET Do_program =" & DataGridView1.Item(3, I).Value & " ,DrgaT_engaz ='" & DataGridView1.Item(4, I).Value & "' ,HadF_status ='" & DataGridView1.Item(5, I).Value & "' WHERE ID =" & DataGridView1.Item(0, I).Value & "; ")
+                UpData2("UPDATE Koth_Procedures SET Do_program =" & DataGridView1.Item(3, I).Value & " ,DrgaT_engaz ='" & Convert.ToString(DataGridView1.Item(4, I).Value).Replace("'", "''") & "' ,HadF_status ='" & Convert.ToString(DataGridView1.Item(5, I).Value).Replace("'", "''") & "' WHERE ID =" & DataGridView1.Item(0, I).Value & "; ")
             Next
 
             MsgBox("تم الحفظ  بنجاح ", my_msgInfo_Style, my_msgCaption)
