@@ -58,6 +58,10 @@ Public Class F_Kotah_Motabah_Eshraf
             ' Reloading refreshes hidden columns 4 and 5, which the grid click reads back into the
             ' note boxes.
             LaodProce()
+            If index < DataGridView1.Rows.Count Then
+                DataGridView1.ClearSelection()
+                DataGridView1.Rows(index).Selected = True
+            End If
 
             MsgBox("تم الحفظ  بنجاح ", my_msgInfo_Style, my_msgCaption)
         End If
