@@ -2,7 +2,7 @@ Public Class F_Koth_Editing
     Private Sub laodDGVAll()
         'دالة عرض المؤشرات حسب الخطة المختارة
         Try
-            ' If the query fails, the grid and count keep their previous contents.
+            ' If the query fails, the grid and count are emptied.
             Dim dt2 As New DataTable
             dt2 = readData("SELECT Kotah_Moasher_ID ,Mjal_name ,Mayar_name ," &
                       "Rmz ,MoashrName ,Nsbah_moasher ,Lavel_now,Lavel_wanted,Modah FROM Sql_Koth_Moashrat " &
@@ -26,6 +26,8 @@ Public Class F_Koth_Editing
                 DGV_kotahMoashrat.Item(8, X).Value = dt2.Rows(X).Item(8)
             Next
         Catch ex As Exception
+            DGV_kotahMoashrat.Rows.Clear()
+            TxT_addMosher.Text = 0
         End Try
     End Sub
     Private Sub laodDGV_Mjal()
@@ -49,6 +51,8 @@ Public Class F_Koth_Editing
                 DGV_kotahMoashrat.Item(8, X).Value = dt2.Rows(X).Item(8)
             Next
         Catch ex As Exception
+            DGV_kotahMoashrat.Rows.Clear()
+            TxT_addMosher.Text = 0
         End Try
     End Sub
     Private Sub laodDGV_Miyar()
@@ -72,6 +76,8 @@ Public Class F_Koth_Editing
                 DGV_kotahMoashrat.Item(8, X).Value = dt2.Rows(X).Item(8)
             Next
         Catch ex As Exception
+            DGV_kotahMoashrat.Rows.Clear()
+            TxT_addMosher.Text = 0
         End Try
     End Sub
     ''' <summary>
@@ -163,6 +169,8 @@ Public Class F_Koth_Editing
             laodDGVAll()
             LaodDGVProceAll()
         Catch ex As Exception
+            DGV_Proce.Rows.Clear()
+            Label10.Text = String.Empty
         End Try
     End Sub
     Private Sub ListMgal_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ListMgal.SelectedIndexChanged
@@ -231,10 +239,12 @@ Public Class F_Koth_Editing
         If TxT_LevelNow.TextLength <> 0 And Not Cmb_Lavel_wanted.SelectedIndex = -1 And Not Cmb_Modah.Text = "" Then
 
             ' Single quotes are doubled so the chosen texts stay inside their SQL string literals.
-            ' The grid is not reloaded here, so its hidden target and period cells keep their old
-            ' values until a list selection reloads it.
+            ' The grid is not reloaded here, so its hidden target and period cells are set to the
+            ' saved values directly.
             UpData("UPDATE Koth_Moashrat SET Lavel_wanted = '" & Replace(Cmb_Lavel_wanted.Text, "'", "''") & "',Modah='" & Replace(Cmb_Modah.Text, "'", "''") &
                    "' WHERE Kotah_Moasher_ID=" & DGV_kotahMoashrat.Item(0, DGV_kotahMoashrat.SelectedRows(0).Index).Value & "")
+            DGV_kotahMoashrat.Item(7, DGV_kotahMoashrat.SelectedRows(0).Index).Value = Cmb_Lavel_wanted.Text
+            DGV_kotahMoashrat.Item(8, DGV_kotahMoashrat.SelectedRows(0).Index).Value = Cmb_Modah.Text
         Else
             MsgBox("فضلا اختر المؤشر من الجدول واكمل البيانات المطلوبه", my_msgCritical_Style, my_msgCaption)
         End If
