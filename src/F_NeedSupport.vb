@@ -26,7 +26,7 @@ Public Class F_NeedSupport
         Call fillListBox(ListMgalEshraf, "MJAL_Eshraf", "MJAL_Eshraf_id", "SELECT MJAL_Eshraf_id, MJAL_Eshraf FROM MJAL_ESHRAF_db WHERE MJAL_Eshraf_id <> 0 order by MJAL_Eshraf_id;")
     End Sub
 
-    Private Sub ListMgalEshraf_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ListMgalEshraf.SelectedIndexChanged
+    Private Sub ListMgalEshraf_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ListMgalEshraf.SelectedIndexChanged, List_Kotah.SelectedIndexChanged
         Try
             LaodDGV_ProceduresEshraf()
         Catch ex As Exception
@@ -36,10 +36,12 @@ Public Class F_NeedSupport
 
     Private Sub Butt_save_Click(sender As Object, e As EventArgs) Handles Butt_save.Click
         For Each row As DataGridViewRow In DGV_ProceduresEshraf.Rows
-            ' An untouched checkbox holds Nothing, which Convert.ToBoolean reads as False, so only
-            ' ticked rows send an update.
+            ' An untouched checkbox holds Nothing, which Convert.ToBoolean reads as False, so such
+            ' rows are saved as not needing support.
             If Convert.ToBoolean(row.Cells("NeedSupport").Value) = True Then
                 UpData2("UPDATE KOTH_Procedures SET NeedSupport=True WHERE ID=" & row.Cells(0).Value & "")
+            Else
+                UpData2("UPDATE KOTH_Procedures SET NeedSupport=False WHERE ID=" & row.Cells(0).Value & "")
             End If
         Next
         MsgBox("تم الحفظ بنجاح ", my_msgInfo_Style, my_msgCaption)
