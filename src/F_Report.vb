@@ -46,6 +46,7 @@ Public Class F_Report
             End With
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 End Class
