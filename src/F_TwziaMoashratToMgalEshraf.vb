@@ -26,7 +26,8 @@ Public Class F_TwziaMoashratToMgalEshraf
 
             Next
         Catch ex As Exception
-
+            Me.DGV_Moashrat.Rows.Clear()
+            MsgBox(ex.Message, my_msgCritical_Style, my_msgCaption)
         End Try
     End Sub
 
@@ -53,7 +54,8 @@ Public Class F_TwziaMoashratToMgalEshraf
                 Me.DGV_Moashrat.Item(5, i).Value = dt.Rows(i).Item(5)
             Next
         Catch ex As Exception
-
+            Me.DGV_Moashrat.Rows.Clear()
+            MsgBox(ex.Message, my_msgCritical_Style, my_msgCaption)
         End Try
     End Sub
 
@@ -116,11 +118,6 @@ Public Class F_TwziaMoashratToMgalEshraf
         For i As Integer = 0 To Me.DGV_Moashrat.Rows.Count - 1
 
 
-            MsgBox(Me.DGV_Moashrat.Item(5, i).Value)
-
-
-
-            MsgBox(Me.DGV_Moashrat.Item(0, i).Value)
             UpData2("UPDATE tb_Moashrat_db SET MJAL_Eshraf_id=" & Me.DGV_Moashrat.Item(5, i).Value & " WHERE Moashr_id=" & Me.DGV_Moashrat.Item(0, i).Value & "; ")
 
             ' The report detail rows for the same indicator get the same area, keeping both tables
