@@ -49,6 +49,8 @@ Public Class Frm_AddProgram
             Cmb_Modah.Text = DTa4.Rows(0)(9).ToString
             TxT_procedure_wsf.Text = DTa4.Rows(0)(10).ToString
         Catch ex As Exception
+            clearMe()
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
     Private Sub Frm_AddProgram_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -138,7 +140,7 @@ Public Class Frm_AddProgram
             myType = "مبادرة"
         End If
         If MsgBox("هل أنت متأكد أنك تريد تحديث المبادرة أو الإجراء الحالي      ", my_msgQuestion_Style, my_msgCaption) = MsgBoxResult.Yes Then
-            UpData("UPDATE Procedures_db Set Moashr_id= " & ComboBox_Moashr.SelectedValue & ", Moashr_name='" & ComboBox_Moashr.Text.Replace("'", "''") & "',Mgal_id=" & ListBox_Mgal.SelectedValue & ",Mayar_id=" & ListBox_miyar.SelectedValue & ",procedureName='" & TxT_procedureName.Text.Replace("'", "''") & "',Eslob='" & TxT_Eslob.Text.Replace("'", "''") & "',procedure_NoA='" & myType & "',ehtyg='" & TxT_ehtyg.Text.Replace("'", "''") & "',Msool='" & TxT_Msool.Text.Replace("'", "''") & "' WHERE procedure_id =" & TxT_Program_id.Text & " AND school_id =" & school_id & " ;")
+            UpData("UPDATE Procedures_db Set Moashr_id= " & ComboBox_Moashr.SelectedValue & ", Moashr_name='" & ComboBox_Moashr.Text.Replace("'", "''") & "',Mgal_id=" & ListBox_Mgal.SelectedValue & ",Mayar_id=" & ListBox_miyar.SelectedValue & ",procedureName='" & TxT_procedureName.Text.Replace("'", "''") & "',Eslob='" & TxT_Eslob.Text.Replace("'", "''") & "',procedure_NoA='" & myType & "',ehtyg='" & TxT_ehtyg.Text.Replace("'", "''") & "',Msool='" & TxT_Msool.Text.Replace("'", "''") & "',Modh='" & Cmb_Modah.Text.Replace("'", "''") & "' WHERE procedure_id =" & TxT_Program_id.Text & " AND school_id =" & school_id & " ;")
             lodDataGridVeiw()
             clearMe()
         End If
@@ -147,8 +149,8 @@ Public Class Frm_AddProgram
     Private Sub DataGridView1_Click(sender As Object, e As EventArgs) Handles DataGridView1.Click
         If DataGridView1.Rows.Count <> 0 Then
             LodTable()
-            Butt_save.Enabled = False
-            Butt_update.Enabled = True
+            Butt_update.Enabled = TxT_Program_id.Text.Length <> 0
+            Butt_save.Enabled = Not Butt_update.Enabled
         End If
     End Sub
 
