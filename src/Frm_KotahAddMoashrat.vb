@@ -122,6 +122,8 @@ Public Class Frm_KotahAddMoashrat
             DGV_kotahMoashrat.DataSource = dt_KotahMoashrat
 
         Catch ex As Exception
+            DGV_kotahMoashrat.DataSource = Nothing
+            TxT_addMosher.Text = ""
         End Try
 
     End Sub
