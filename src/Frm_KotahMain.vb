@@ -18,18 +18,20 @@ Public Class Frm_KotahMain
             MessageBox.Show("فضلا يجب اختيار   مستوى نواتج التعلم", "تنبية", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, MessageBoxOptions.RightAlign)
             Return
         End If
-        InsertData(" INSERT INTO KOTH_Main (KOTH_Name, Laval_ReportLast, Laval_NWTG,Date_Koth,school_id ) values ('" & Tx_KOTH_Name.Text.Replace("'", "''") & "','" & Cmb_Laval_ReportLast.Text.Replace("'", "''") & "','" & Cmb_Laval_NWTG.Text.Replace("'", "''") & "','" & DP_Date_Koth.Value.ToString("yyyy/MM/dd") & "', " & school_id & ")")
+        InsertData(" INSERT INTO KOTH_Main (KOTH_Name, Laval_ReportLast, Laval_NWTG,Date_Koth,school_id ) values ('" & Tx_KOTH_Name.Text.Replace("'", "''") & "','" & Cmb_Laval_ReportLast.Text.Replace("'", "''") & "','" & Cmb_Laval_NWTG.Text.Replace("'", "''") & "','" & DP_Date_Koth.Value.ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture) & "', " & school_id & ")")
         '--------------------------------------------------وضع خطط التحسين والتطوير في القائمة ------------------------
         fillListBox(List_Kotah, "KOTH_Name", "KOTH_Main_ID", "SELECT KOTH_Main.KOTH_Main_ID, KOTH_Main.KOTH_Name FROM KOTH_Main WHERE (((school_id)=" & school_id & "));")
     End Sub
 
     Private Sub Btn_editeReport_Click(sender As Object, e As EventArgs) Handles Btn_update.Click
-        UpData(" UPDATE KOTH_Main SET KOTH_Name='" & Tx_KOTH_Name.Text.Replace("'", "''") & "', Laval_ReportLast ='" & Cmb_Laval_ReportLast.Text.Replace("'", "''") & "', Laval_NWTG ='" & Cmb_Laval_NWTG.Text.Replace("'", "''") & "',Date_Koth ='" & DP_Date_Koth.Value.ToString("yyyy/MM/dd") & "' WHERE koth_main_id = " & List_Kotah.SelectedValue & "; ")
+        UpData(" UPDATE KOTH_Main SET KOTH_Name='" & Tx_KOTH_Name.Text.Replace("'", "''") & "', Laval_ReportLast ='" & Cmb_Laval_ReportLast.Text.Replace("'", "''") & "', Laval_NWTG ='" & Cmb_Laval_NWTG.Text.Replace("'", "''") & "',Date_Koth ='" & DP_Date_Koth.Value.ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture) & "' WHERE koth_main_id = " & List_Kotah.SelectedValue & "; ")
+        fillListBox(List_Kotah, "KOTH_Name", "KOTH_Main_ID", "SELECT KOTH_Main_ID, KOTH_Name FROM KOTH_Main WHERE (((school_id)=" & school_id & "));")
         TextClear()
     End Sub
 
     Private Sub List_Kotah_MouseClick(sender As Object, e As MouseEventArgs) Handles List_Kotah.MouseClick
         Dim data As New DataTable
+        If List_Kotah.SelectedValue Is Nothing Then Return
         data = readData("SELECT KOTH_Main_ID, KOTH_Name ,Laval_ReportLast, Laval_NWTG,Date_Koth FROM KOTH_Main WHERE koth_main_id = " & List_Kotah.SelectedValue & ";")
         If data.Rows.Count = 0 Then
         Else
