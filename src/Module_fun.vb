@@ -116,6 +116,8 @@ Module Module_fun
 
         Catch ex As Exception
             MessageBox.Show(ex.Message)
+        Finally
+            conn_main.Close()
         End Try
 
 
@@ -130,6 +132,8 @@ Module Module_fun
             conn_main.Close()
         Catch ex As Exception
             MessageBox.Show(ex.Message)
+        Finally
+            conn_main.Close()
         End Try
     End Sub
     Sub DeletData(sql As String)
@@ -142,6 +146,8 @@ Module Module_fun
             conn_main.Close()
         Catch ex As Exception
             MessageBox.Show(ex.Message)
+        Finally
+            conn_main.Close()
         End Try
     End Sub
     Sub InsertData(sql As String)
@@ -156,6 +162,8 @@ Module Module_fun
 
         Catch ex As Exception
             MessageBox.Show(ex.Message)
+        Finally
+            conn_main.Close()
         End Try
 
 
@@ -172,8 +180,11 @@ Module Module_fun
         If conn_main.State = ConnectionState.Closed Then
             conn_main.Open()
         End If
-        s.ExecuteNonQuery()
-        conn_main.Close()
+        Try
+            s.ExecuteNonQuery()
+        Finally
+            conn_main.Close()
+        End Try
     End Sub
     Sub InsertData2(sql As String)
         Try
@@ -185,6 +196,8 @@ Module Module_fun
             conn_main.Close()
         Catch ex As Exception
             MessageBox.Show(ex.Message)
+        Finally
+            conn_main.Close()
         End Try
     End Sub
     Sub ExportToExcel_DT(dtTemp As DataTable, FilePath As String)
