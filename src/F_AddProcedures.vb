@@ -3,7 +3,7 @@ Public Class F_AddProcedures
 
 
     Private Sub lodProcedure()
-        If DGV_kothMoasher.Rows.Count = 0 Then
+        If DGV_kothMoasher.SelectedRows.Count = 0 Then
             Exit Sub
         End If
         ' Requires a selected row; the grid uses full-row selection, so a click on a row selects

@@ -42,7 +42,7 @@ Public Class F_Emp
     End Sub
 
     Private Sub DataGridView1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGridView1.Click
-        If DataGridView1.Rows.Count <> 0 Then
+        If DataGridView1.SelectedRows.Count <> 0 Then
             ' Indexes 1 and 2 follow the designer column order empName, empJob; reordering the
             ' grid columns changes what loads here.
             TxT_empName.Text = DataGridView1.Item(1, Me.DataGridView1.SelectedRows.Item(0).Index).Value.ToString()

@@ -74,7 +74,7 @@ Public Class F_Kotah_Motabah_Eshraf
     End Sub
 
     Private Sub DataGridView1_Click(sender As Object, e As EventArgs) Handles DataGridView1.Click
-        If (DataGridView1.Rows.Count <> 0) Then
+        If (DataGridView1.SelectedRows.Count <> 0) Then
             TxT_DAM_ligan.Clear()
             TxT_DAM_mshref.Clear()
             Dim index As Integer = DataGridView1.SelectedRows(0).Index

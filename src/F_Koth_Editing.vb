@@ -204,8 +204,8 @@ Public Class F_Koth_Editing
     End Sub
 
     Private Sub DGV_kotahMoashrat_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DGV_kotahMoashrat.CellContentClick
-        ' A click on an empty grid does nothing.
-        If DGV_kotahMoashrat.Rows.Count = 0 Then
+        ' A click with no selected row does nothing.
+        If DGV_kotahMoashrat.SelectedRows.Count = 0 Then
 
         Else
             ' The grid uses full-row selection, so the clicked row is SelectedRows(0). Columns 3

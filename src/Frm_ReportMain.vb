@@ -60,7 +60,7 @@ Public Class Frm_ReportMain
     End Sub
 
     Private Sub DGV_Reports_MouseClick(sender As Object, e As MouseEventArgs) Handles DGV_Reports.MouseClick
-        If DGV_Reports.Rows.Count = 0 Then Exit Sub
+        If DGV_Reports.SelectedRows.Count = 0 Then Exit Sub
 
         Tx_Report_Quarinor.Text = DGV_Reports.Item(1, DGV_Reports.SelectedRows.Item(0).Index).Value
         Tx_Nsbah_school.Text = DGV_Reports.Item(2, DGV_Reports.SelectedRows.Item(0).Index).Value
