@@ -95,8 +95,9 @@ Public Class PlanScreenTests
         SelectRow(f.DataGridView1, 1)
         Raise(f.DataGridView1, "OnClick")
         f.TxT_Msool.Text = "الوكيل"
+        f.Cmb_Modah.Text = "فصل دراسي"
         f.Butt_update.PerformClick()
-        Assert.Equal("الوكيل", Scalar("SELECT Msool FROM Procedures_db WHERE procedureName = 'توزيع المهام'"))
+        Assert.Equal("الوكيل|فصل دراسي", Scalar("SELECT Msool || '|' || Modh FROM Procedures_db WHERE procedureName = 'توزيع المهام'"))
         SelectRow(f.DataGridView1, 1)
         f.Butt_print.PerformClick()
         Assert.Equal("توزيع المهام", ReportTests.Shown().Item1.Rows(0).Cells("procedureName").Value)
@@ -158,6 +159,9 @@ Public Class PlanScreenTests
         f.Cmb_Modah.Text = "عام دراسي"
         f.Butt_save.PerformClick()
         Assert.Equal(f.Cmb_Lavel_wanted.Text & "|عام دراسي", Scalar("SELECT Lavel_wanted || '|' || Modah FROM Koth_Moashrat WHERE Kotah_Moasher_ID = 1"))
+        f.Cmb_Modah.Text = ""
+        Raise(f.DGV_kotahMoashrat, "OnCellContentClick", New DataGridViewCellEventArgs(3, 0))
+        Assert.Equal("عام دراسي", f.Cmb_Modah.Text)
         f.Butt_print.PerformClick()
         Assert.Equal(5, ReportTests.Shown().Item1.Rows.Count)
         f.Butt_printMnsah.PerformClick()
@@ -198,9 +202,10 @@ Public Class PlanScreenTests
         f.ListMgalEshraf.SelectedIndex = 0
         Assert.Equal({"تدريب القادة", "مجتمع تعلم"}, Column(f.DGV_ProceduresEshraf, 2))
         Assert.True(CBool(f.DGV_ProceduresEshraf.Rows(0).Cells(3).Value))
+        f.DGV_ProceduresEshraf.Rows(0).Cells(3).Value = False
         f.DGV_ProceduresEshraf.Rows(1).Cells(3).Value = True
         f.Butt_save.PerformClick()
-        Assert.True(CBool(Scalar("SELECT NeedSupport FROM KOTH_Procedures WHERE ID = 2")))
+        Assert.Equal("0|1", Scalar("SELECT group_concat(NeedSupport, '|') FROM KOTH_Procedures WHERE ID < 3"))
     End Sub
 
     <Fact>
@@ -216,6 +221,12 @@ Public Class PlanScreenTests
         f.TxT_Eslob.Text = "ورشة عمل"
         f.Butt_save.PerformClick()
         Assert.Equal("ورشة عمل|2", Scalar("SELECT Eslob || '|' || Element_id FROM KOTH_Procedures WHERE ID = 1"))
+        f.Cmb_Elements.SelectedIndex = 0
+        SelectRow(f.DGV_ProceduresEshraf, 0)
+        Raise(f.DGV_ProceduresEshraf, "OnMouseClick")
+        f.TxT_Msool.Text = "الوكيل"
+        f.Butt_save.PerformClick()
+        Assert.Equal("الوكيل|2", Scalar("SELECT Msool || '|' || Element_id FROM KOTH_Procedures WHERE ID = 1"))
         f.Butt_print.PerformClick()
         Assert.Equal({"السجلات", ""}, Column(ReportTests.Shown().Item1, ReportTests.Shown().Item1.Columns("ElementName").Index))
     End Sub
@@ -229,9 +240,9 @@ Public Class PlanScreenTests
         Assert.Equal({"تدريب القادة", "مجتمع تعلم"}, Column(f.DataGridView1, 2))
         f.DataGridView1.Item(3, 0).Value = True
         f.DataGridView1.Item(4, 0).Value = "100"
-        f.DataGridView1.Item(5, 0).Value = "تحقق"
+        f.DataGridView1.Item(5, 0).Value = "تحقق 'جزئيا'"
         f.Butt_save.PerformClick()
-        Assert.Equal("1|100|تحقق", Scalar("SELECT Do_program || '|' || DrgaT_engaz || '|' || HadF_status FROM KOTH_Procedures WHERE ID = 1"))
+        Assert.Equal("1|100|تحقق 'جزئيا'", Scalar("SELECT Do_program || '|' || DrgaT_engaz || '|' || HadF_status FROM KOTH_Procedures WHERE ID = 1"))
         f.btn_print.PerformClick()
         Assert.Equal(5, ReportTests.Shown().Item1.Rows.Count)
     End Sub
@@ -251,5 +262,14 @@ Public Class PlanScreenTests
         Assert.Equal("تمت المتابعة|يحتاج دعم", Scalar("SELECT DAM_ligan || '|' || DAM_mshref FROM KOTH_Procedures WHERE ID = 3"))
         f.Butt_printMjal.PerformClick()
         Assert.Equal(1, ReportTests.Shown().Item1.Rows.Count)
+        Query("UPDATE KOTH_Procedures SET NeedSupport = 1 WHERE ID = 2;")
+        f.ListMgalEshraf.SelectedIndex = 0
+        SelectRow(f.DataGridView1, 1)
+        Raise(f.DataGridView1, "OnClick")
+        f.TxT_DAM_ligan.Text = "أولى"
+        f.Butt_save.PerformClick()
+        f.TxT_DAM_ligan.Text = "ثانية"
+        f.Butt_save.PerformClick()
+        Assert.Equal("|ثانية", Scalar("SELECT group_concat(ifnull(DAM_ligan, ''), '|') FROM KOTH_Procedures WHERE ID < 3"))
     End Sub
 End Class

@@ -67,14 +67,21 @@ Public Class PlanTests
         f.Tx_KOTH_Name.Text = "خطة 1447"
         f.Cmb_Laval_ReportLast.Text = "التقدم"
         f.Cmb_Laval_NWTG.Text = "الانطلاق"
-        f.Btn_save.PerformClick()
-        Assert.Equal("الانطلاق", Scalar("SELECT Laval_NWTG FROM KOTH_Main WHERE KOTH_Name = 'خطة 1447'"))
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("ar-SA")
+        Try
+            f.Btn_save.PerformClick()
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
+        Assert.Equal("الانطلاق|" & f.DP_Date_Koth.Value.ToString("yyyy/MM/dd", Globalization.CultureInfo.InvariantCulture), Scalar("SELECT Laval_NWTG || '|' || Date_Koth FROM KOTH_Main WHERE KOTH_Name = 'خطة 1447'"))
         Assert.Equal(1, f.List_Kotah.Items.Count)
         f.List_Kotah.SelectedIndex = 0
         Raise(f.List_Kotah, "OnMouseClick")
         f.Tx_KOTH_Name.Text = "خطة معدلة"
         f.Btn_update.PerformClick()
         Assert.Equal(1L, Scalar("SELECT COUNT(*) FROM KOTH_Main WHERE KOTH_Name = 'خطة معدلة'"))
+        Assert.Equal("خطة معدلة", f.List_Kotah.GetItemText(f.List_Kotah.Items(0)))
         Raise(f.List_Kotah, "OnMouseClick")
         f.Btn_delet.PerformClick()
         Assert.Equal(0L, Scalar("SELECT COUNT(*) FROM KOTH_Main"))
