@@ -1,7 +1,7 @@
 Imports ClosedXML.Excel
 Imports TelbeTia
 
-''' <summary>Job 9: a report's analysis, its filters, its print and its export to .xlsx.</summary>
+''' <summary>A report's analysis, its filters, its print and its export to .xlsx.</summary>
 Public Class AnalysisTests
     Inherits TestBase
 

@@ -1,7 +1,7 @@
 Imports System.Reflection
 Imports TelbeTia
 
-''' <summary>Job 26: back up and restore, through Module_backup's subs as the settings menu calls them.</summary>
+''' <summary>Back up and restore, through Module_backup's subs as the settings menu calls them.</summary>
 Public Class BackupTests
     Inherits TestBase
 

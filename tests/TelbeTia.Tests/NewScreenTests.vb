@@ -1,6 +1,6 @@
 Imports TelbeTia
 
-''' <summary>Jobs 4, 6, 10 and 19: the committees, tools, standards and elements screens.</summary>
+''' <summary>The committees, tools, standards and elements screens.</summary>
 Public Class NewScreenTests
     Inherits TestBase
 

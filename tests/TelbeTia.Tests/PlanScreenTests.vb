@@ -1,6 +1,6 @@
 Imports TelbeTia
 
-''' <summary>Jobs 3, 5, 11 and 14 to 21: the staff, supervision-domain, procedure and plan screens.</summary>
+''' <summary>The staff, supervision-domain, procedure and plan screens.</summary>
 Public Class PlanScreenTests
     Inherits TestBase
 

@@ -1,6 +1,6 @@
 Imports TelbeTia
 
-''' <summary>Jobs 7, 8, 12 and 13: reports, their indicators, plans, and copying report indicators into a plan.</summary>
+''' <summary>Reports, their indicators, plans, and copying report indicators into a plan.</summary>
 Public Class PlanTests
     Inherits TestBase
 

@@ -1,7 +1,7 @@
 Imports MySql.Data.MySqlClient
 Imports TelbeTia
 
-''' <summary>Jobs 22 to 25: the panels of F_Regiset, against the online server's stand-in (MariaDB).</summary>
+''' <summary>The panels of F_Regiset, against the online server's stand-in (MariaDB).</summary>
 Public Class RegistrationTests
     Inherits TestBase
 

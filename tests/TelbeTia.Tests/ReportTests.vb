@@ -1,6 +1,6 @@
 Imports TelbeTia
 
-''' <summary>Job 2 and the reports: F_Report shows each report that a print button names.</summary>
+''' <summary>The reports: F_Report shows each report that a print button names.</summary>
 Public Class ReportTests
     Inherits TestBase
 

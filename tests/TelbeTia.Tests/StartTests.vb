@@ -1,4 +1,4 @@
-''' <summary>Job 1: the start, and the registration check it runs.</summary>
+''' <summary>The start, and the registration check it runs.</summary>
 Public Class StartTests
     Inherits TestBase
 
