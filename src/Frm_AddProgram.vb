@@ -123,9 +123,9 @@ Public Class Frm_AddProgram
     End Sub
 
     Private Sub Butt_delet_Click(sender As Object, e As EventArgs) Handles Butt_delet.Click
-        Dim xywe As String = "DELETE * FROM Procedures_db WHERE (((procedure_id) =" & TxT_Program_id.Text & ") AND ((school_id)=" & school_id & "));"
+        Dim DataDelet As String = "DELETE * FROM Procedures_db WHERE (((procedure_id) =" & TxT_Program_id.Text & ") AND ((school_id)=" & school_id & "));"
         If MsgBox("هل أنت متأكد أنك تريد حذف المبادرة أو الإجراء    ", my_msgQuestion_Style, my_msgCaption) = MsgBoxResult.Yes Then
-            DeletData(xywe)
+            DeletData(DataDelet)
             lodDataGridVeiw()
             clearMe()
         End If

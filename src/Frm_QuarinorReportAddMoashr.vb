@@ -136,17 +136,17 @@ Public Class Frm_QuarinorReportAddMoashr
 
     Private Sub TxT_NSBAH_TextChanged(sender As Object, e As EventArgs) Handles TxT_NSBAH.TextChanged
         If TxT_NSBAH.TextLength = 0 Then Exit Sub
-        Dim mba As Double
+        Dim nsbah As Double
         ' The text is converted to Double implicitly, so input that is not a number raises an
         ' exception in this handler.
-        mba = TxT_NSBAH.Text
+        nsbah = TxT_NSBAH.Text
         ' Up to 50 selects the last level in LB_Level and above 50 up to 75 selects the third.
         ' Above 75 the level is left for the user to pick. For example, 50 gives the last level,
         ' 50.5 the third, and 80 leaves the choice unchanged.
-        If mba <= 50 Then
+        If nsbah <= 50 Then
             LB_Level.Text = "التهيئة"
         End If
-        If mba > 50 And mba <= 75 Then
+        If nsbah > 50 And nsbah <= 75 Then
             LB_Level.Text = "الانطلاق"
         End If
 
