@@ -5,15 +5,9 @@ Public Class F_KothEshrafAnalysis
     Private Sub laodDGVEshraf(ff As String)
         Dim dt As New DataTable
         dt = readData("SELECT MJAL_Eshraf as [المجال الاشرافي],Rmz as [رمز المؤشر],MoashrName as [المؤشر],Nsbah_moasher as [الأداء],Lavel_now as [المستوى],PriorityName as [الأولوية],Strengths_Weaknesses as [قوة / ضعف] FROM Sql_KOTH_Moashrat_Eshraf WHERE koth_main_id=" & List_Kotah.SelectedValue & " ORDER BY " & ff & " ; ")
-        ' On an empty result the grid and count are cleared to show the selected plan has no rows.
-        If dt.Rows.Count = 0 Then
-            TxT_addMosher.Text = dt.Rows.Count
-            DGV_kotahMoashrat.DataSource = dt
-            Exit Sub
-        Else
-            TxT_addMosher.Text = dt.Rows.Count
-            DGV_kotahMoashrat.DataSource = dt
-        End If
+        ' An empty result empties the grid and the count, so they show that the plan has no rows.
+        TxT_addMosher.Text = dt.Rows.Count
+        DGV_kotahMoashrat.DataSource = dt
     End Sub
 
     Private Sub sarchDGVEshrafLavel()
