@@ -38,11 +38,7 @@ Public Class F_NeedSupport
         For Each row As DataGridViewRow In DGV_ProceduresEshraf.Rows
             ' An untouched checkbox holds Nothing, which Convert.ToBoolean reads as False, so such
             ' rows are saved as not needing support.
-            If Convert.ToBoolean(row.Cells("NeedSupport").Value) = True Then
-                UpData2("UPDATE KOTH_Procedures SET NeedSupport=True WHERE ID=" & row.Cells(0).Value & "")
-            Else
-                UpData2("UPDATE KOTH_Procedures SET NeedSupport=False WHERE ID=" & row.Cells(0).Value & "")
-            End If
+            UpData2("UPDATE KOTH_Procedures SET NeedSupport=" & Convert.ToBoolean(row.Cells("NeedSupport").Value) & " WHERE ID=" & row.Cells(0).Value & "")
         Next
         MsgBox("تم الحفظ بنجاح ", my_msgInfo_Style, my_msgCaption)
     End Sub
