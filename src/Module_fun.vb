@@ -129,7 +129,6 @@ Module Module_fun
                 conn_main.Open()
             End If
             s.ExecuteNonQuery()
-            conn_main.Close()
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally
@@ -143,7 +142,6 @@ Module Module_fun
                 conn_main.Open()
             End If
             s.ExecuteNonQuery()
-            conn_main.Close()
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally
@@ -193,7 +191,6 @@ Module Module_fun
                 conn_main.Open()
             End If
             s.ExecuteNonQuery()
-            conn_main.Close()
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally
