@@ -50,11 +50,11 @@ Public Class F_AddProcedures
         Dim sqlMoasherKoth As String = "SELECT Kotah_Moasher_ID ,koth_main_id ,Moashr_id ,Rmz ,MoashrName FROM Sql_Koth_Moashrat WHERE koth_main_id=" & ListBox_Koth_main.SelectedValue & " ORDER BY Rmz ;"
         Dim db_MoasherKoth As New DataTable
         db_MoasherKoth = readData(sqlMoasherKoth)
-        ' Returns before the grid is cleared, so the rows already shown stay in place while the
-        ' count shows 0.
+        ' With no indicators the grid is cleared and the count shows 0.
         If db_MoasherKoth.Rows.Count = 0 Then
             MessageBox.Show("  لايوجد مؤشرات مضافة لهذه الخطة" & Environment.NewLine & " فضلا اضف المؤشرات من شاشة إختيار المؤشرات للخطة ", "تنبية", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, MessageBoxOptions.RightAlign)
             TxT_addMoashrat.Text = db_MoasherKoth.Rows.Count
+            DGV_kothMoasher.Rows.Clear()
             Exit Sub
         End If
         DGV_kothMoasher.Rows.Clear()
@@ -76,6 +76,7 @@ Public Class F_AddProcedures
         If db_MoasherKoth.Rows.Count = 0 Then
             MessageBox.Show("  لايوجد مؤشرات مضافة لهذه الخطة" & Environment.NewLine & " فضلا اضف المؤشرات من شاشة إختيار المؤشرات للخطة ", "تنبية", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, MessageBoxOptions.RightAlign)
             TxT_addMoashrat.Text = db_MoasherKoth.Rows.Count
+            DGV_kothMoasher.Rows.Clear()
             Exit Sub
         End If
         DGV_kothMoasher.Rows.Clear()
@@ -97,6 +98,7 @@ Public Class F_AddProcedures
         If db_MoasherKoth.Rows.Count = 0 Then
             MessageBox.Show("  لايوجد مؤشرات مضافة لهذه الخطة" & Environment.NewLine & " فضلا اضف المؤشرات من شاشة إختيار المؤشرات للخطة ", "تنبية", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, MessageBoxOptions.RightAlign)
             TxT_addMoashrat.Text = db_MoasherKoth.Rows.Count
+            DGV_kothMoasher.Rows.Clear()
             Exit Sub
         End If
         DGV_kothMoasher.Rows.Clear()
@@ -133,6 +135,7 @@ Public Class F_AddProcedures
         ' Every link for this plan indicator is deleted before the ticked rows are written back,
         ' so unticking a procedure and saving removes it. The plan id comes from the list box here
         ' but from grid column 1 in lodProcedure; both must name the same plan.
+        If DGV_kothMoasher.SelectedRows.Count = 0 Then Exit Sub
         DeletData("DELETE * FROM  KOTH_Procedures WHERE KOTH_Main_id=" & ListBox_Koth_main.SelectedValue & " AND Kotah_Moashrat_id=" & DGV_kothMoasher.Item(0, DGV_kothMoasher.SelectedRows(0).Index).Value & " ")
         For Each kRow As DataGridViewRow In DGV_Procedures.Rows
 

@@ -109,6 +109,7 @@ Public Class PlanScreenTests
     <Fact>
     Public Sub AddProcedures_TicksProceduresForAPlanIndicatorWithADuration()
         SeedPlan()
+        Query("INSERT INTO KOTH_Main (KOTH_Main_ID, KOTH_Name, school_id) VALUES (2, 'خطة بلا مؤشرات', 1);")
         Dim f = Open(New F_AddProcedures())
         f.ListBox_Koth_main.SelectedIndex = 0
         Raise(f.ListBox_Koth_main, "OnMouseClick")
@@ -125,6 +126,11 @@ Public Class PlanScreenTests
         f.DGV_Procedures.Rows(1).Cells("chkProgram").Value = False
         f.Butt_save.PerformClick()
         Assert.Equal("مجتمع تعلم", Scalar("SELECT group_concat(ProcedureName) FROM KOTH_Procedures"))
+        f.ListBox_Koth_main.SelectedIndex = 1
+        Raise(f.ListBox_Koth_main, "OnMouseClick")
+        Assert.Equal(0, f.DGV_kothMoasher.Rows.Count)
+        f.Butt_save.PerformClick()
+        Assert.Equal(1L, Scalar("SELECT COUNT(*) FROM KOTH_Procedures"))
     End Sub
 
     <Fact>
