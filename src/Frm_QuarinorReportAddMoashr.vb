@@ -70,8 +70,9 @@ Public Class Frm_QuarinorReportAddMoashr
 
     Private Sub Btn_add_Click(sender As Object, e As EventArgs) Handles Btn_add.Click
         Dim row As Integer
+        If DGV_Moshr_db.SelectedRows.Count = 0 OrElse DGV_Reports.SelectedRows.Count = 0 Then Exit Sub
         row = DGV_Moshr_db.SelectedRows(0).Index
-        If TxT_NSBAH.Text = String.Empty Then
+        If Not IsNumeric(TxT_NSBAH.Text) Then
             MessageBox.Show("فضلا يجب كتابة نسبة المؤشر الموجودة في التقرير الصادر من منصة التقويم", "تنبية", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, MessageBoxOptions.RightAlign)
             Exit Sub
         End If
@@ -84,12 +85,11 @@ Public Class Frm_QuarinorReportAddMoashr
         ' this indicator and report exists.
         If Serch_Count_Table("SELECT Moashr_id FROM Rport_Quarinor_detales WHERE  Moashr_id =" & DGV_Moshr_db(0, row).Value & " AND Report_Quarinor_ID=" & DGV_Reports(0, DGV_Reports.SelectedRows(0).Index).Value & ";") = False Then
 
-            ' The percentage goes through CDbl, so text that is not a number stops the insert with
-            ' an exception.
+            ' The percentage was checked above to be a number before it goes through CDbl.
             InsertData("INSERT INTO Rport_Quarinor_detales (Report_Quarinor_ID, Moashr_id ,Mgal_id ,Miyar_id ,MJAL_Eshraf_id,Rmz ,Moashr_name ,NSBH ,Moashr_Level,school_id ) values (" & DGV_Reports(0, DGV_Reports.SelectedRows(0).Index).Value & "," & DGV_Moshr_db(0, row).Value & "," & DGV_Moshr_db(1, row).Value & "," & DGV_Moshr_db(2, row).Value & "," & DGV_Moshr_db(3, row).Value & ",'" & Replace(DGV_Moshr_db(4, row).Value & "", "'", "''") & "','" & Replace(DGV_Moshr_db(5, row).Value & "", "'", "''") & "'," & CDbl(TxT_NSBAH.Text) & ",'" & LB_Level.Text & "'," & school_id & ")")
             lodDataGridview2()
-            ' Clearing the text fires TextChanged, which exits on an empty box, so the level is
-            ' reset separately below.
+            ' Clearing the text fires TextChanged, which exits on a box with no number, so the
+            ' level is reset separately below.
             TxT_NSBAH.Text = String.Empty
             LB_Level.SelectedIndex = -1
         Else
@@ -100,6 +100,7 @@ Public Class Frm_QuarinorReportAddMoashr
     Private Sub Butt_delet_Click(sender As Object, e As EventArgs) Handles Butt_delet.Click
         Dim row As Integer
         Dim Sql As String
+        If DGV_ReportMosher.SelectedRows.Count = 0 Then Exit Sub
         row = DGV_ReportMosher.SelectedRows(0).Index
         ' The hidden detail id in column 0 identifies the row to delete.
         Sql = "DELETE * FROM Rport_Quarinor_detales WHERE (((Rep_Quarinor_detales_id) =" & DGV_ReportMosher(0, row).Value & "));"
@@ -130,15 +131,15 @@ Public Class Frm_QuarinorReportAddMoashr
 
     Private Sub Butt_print_Click(sender As Object, e As EventArgs) Handles Butt_print.Click
         Dim row As Integer
+        If DGV_Reports.SelectedRows.Count = 0 Then Exit Sub
         row = DGV_Reports.SelectedRows(0).Index
         MyPrintReport("SELECT * From Sql_ReportQuarinor WHERE (((Report_Quarinor_ID) =" & DGV_Reports(0, row).Value & ")) ORDER BY NSBH;", "Rep_mosher_tableQuarinor.rdlc")
     End Sub
 
     Private Sub TxT_NSBAH_TextChanged(sender As Object, e As EventArgs) Handles TxT_NSBAH.TextChanged
-        If TxT_NSBAH.TextLength = 0 Then Exit Sub
+        If Not IsNumeric(TxT_NSBAH.Text) Then Exit Sub
         Dim nsbah As Double
-        ' The text is converted to Double implicitly, so input that is not a number raises an
-        ' exception in this handler.
+        ' The text is converted to Double implicitly; text that is not a number has left above.
         nsbah = TxT_NSBAH.Text
         ' Up to 50 selects the last level in LB_Level and above 50 up to 75 selects the third.
         ' Above 75 the level is left for the user to pick. For example, 50 gives the last level,

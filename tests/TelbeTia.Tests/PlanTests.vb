@@ -32,12 +32,20 @@ Public Class PlanTests
     Public Sub QuarinorReportAddMoashr_AddsIndicatorsWithTheirLevelsAndDeletesOne()
         AddReport("تقرير")
         Dim f = Open(New Frm_QuarinorReportAddMoashr())
+        f.Btn_add.PerformClick()
+        f.Butt_delet.PerformClick()
+        f.DGV_Reports.ClearSelection()
+        f.Butt_print.PerformClick()
+        Assert.Empty(Messages)
         f.ListBox_Mgal2.SelectedIndex = 0
         f.ListBox_miyar2.SelectedIndex = 0
         SelectRow(f.DGV_Reports, 0)
         Raise(f.DGV_Reports, "OnMouseClick")
         Assert.Equal(2, f.DGV_Moshr_db.Rows.Count)
         SelectRow(f.DGV_Moshr_db, 0)
+        f.TxT_NSBAH.Text = "أ"
+        f.Btn_add.PerformClick()
+        Assert.Equal("فضلا يجب كتابة نسبة المؤشر الموجودة في التقرير الصادر من منصة التقويم", Messages.Single())
         f.TxT_NSBAH.Text = "40"
         Assert.Equal("التهيئة", f.LB_Level.Text)
         f.Btn_add.PerformClick()
