@@ -50,14 +50,13 @@ Public Class F_AddProcedures
         Dim sqlMoasherKoth As String = "SELECT Kotah_Moasher_ID ,koth_main_id ,Moashr_id ,Rmz ,MoashrName FROM Sql_Koth_Moashrat WHERE koth_main_id=" & ListBox_Koth_main.SelectedValue & " ORDER BY Rmz ;"
         Dim db_MoasherKoth As New DataTable
         db_MoasherKoth = readData(sqlMoasherKoth)
-        ' With no indicators the grid is cleared and the count shows 0.
+        ' The grid is cleared first, so with no indicators it stays empty and the count shows 0.
+        DGV_kothMoasher.Rows.Clear()
         If db_MoasherKoth.Rows.Count = 0 Then
             MessageBox.Show("  لايوجد مؤشرات مضافة لهذه الخطة" & Environment.NewLine & " فضلا اضف المؤشرات من شاشة إختيار المؤشرات للخطة ", "تنبية", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, MessageBoxOptions.RightAlign)
             TxT_addMoashrat.Text = db_MoasherKoth.Rows.Count
-            DGV_kothMoasher.Rows.Clear()
             Exit Sub
         End If
-        DGV_kothMoasher.Rows.Clear()
         For i = 0 To db_MoasherKoth.Rows.Count - 1
             DGV_kothMoasher.Rows.Add()
             DGV_kothMoasher.Item(0, i).Value = db_MoasherKoth.Rows(i)(0)
@@ -73,13 +72,12 @@ Public Class F_AddProcedures
         Dim sqlMoasherKoth As String = "SELECT Kotah_Moasher_ID ,koth_main_id ,Moashr_id ,Rmz ,MoashrName FROM Sql_Koth_Moashrat WHERE koth_main_id=" & ListBox_Koth_main.SelectedValue & " AND Mgal_id=" & ListMgal.SelectedValue & " ORDER BY Rmz ;"
         Dim db_MoasherKoth As New DataTable
         db_MoasherKoth = readData(sqlMoasherKoth)
+        DGV_kothMoasher.Rows.Clear()
         If db_MoasherKoth.Rows.Count = 0 Then
             MessageBox.Show("  لايوجد مؤشرات مضافة لهذه الخطة" & Environment.NewLine & " فضلا اضف المؤشرات من شاشة إختيار المؤشرات للخطة ", "تنبية", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, MessageBoxOptions.RightAlign)
             TxT_addMoashrat.Text = db_MoasherKoth.Rows.Count
-            DGV_kothMoasher.Rows.Clear()
             Exit Sub
         End If
-        DGV_kothMoasher.Rows.Clear()
         For i = 0 To db_MoasherKoth.Rows.Count - 1
             DGV_kothMoasher.Rows.Add()
             DGV_kothMoasher.Item(0, i).Value = db_MoasherKoth.Rows(i)(0)
@@ -95,13 +93,12 @@ Public Class F_AddProcedures
         Dim sqlMoasherKoth As String = "SELECT Kotah_Moasher_ID ,koth_main_id ,Moashr_id ,Rmz ,MoashrName FROM Sql_Koth_Moashrat WHERE koth_main_id=" & ListBox_Koth_main.SelectedValue & " AND MJAL_Eshraf_id=" & ListMgalEshraf.SelectedValue & " ORDER BY Rmz ;"
         Dim db_MoasherKoth As New DataTable
         db_MoasherKoth = readData(sqlMoasherKoth)
+        DGV_kothMoasher.Rows.Clear()
         If db_MoasherKoth.Rows.Count = 0 Then
             MessageBox.Show("  لايوجد مؤشرات مضافة لهذه الخطة" & Environment.NewLine & " فضلا اضف المؤشرات من شاشة إختيار المؤشرات للخطة ", "تنبية", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, MessageBoxOptions.RightAlign)
             TxT_addMoashrat.Text = db_MoasherKoth.Rows.Count
-            DGV_kothMoasher.Rows.Clear()
             Exit Sub
         End If
-        DGV_kothMoasher.Rows.Clear()
         For i = 0 To db_MoasherKoth.Rows.Count - 1
             DGV_kothMoasher.Rows.Add()
             DGV_kothMoasher.Item(0, i).Value = db_MoasherKoth.Rows(i)(0)
